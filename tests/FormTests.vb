@@ -12,6 +12,7 @@ Public Class FormTests
         Using Form = NewForm()
             Assert.Equal("Попытка номер 1", Form.lblTryNum.Text)
             Assert.Equal("Игра не начата", Form.lblResult.Text)
+            Assert.NotEmpty(Form.lblHelpText.Text)
         End Using
     End Sub
 
