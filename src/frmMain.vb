@@ -139,7 +139,8 @@ Public Class frmMain
         Else
             cmdAbout.Text = "О программе"
             cmdNewGame.Enabled = True
-            tmrGameTime.Start()
+            ' Only a running game resumes: "Ввод" is enabled from a new game until its win or loss.
+            If cmdOk.Enabled Then tmrGameTime.Start()
             TipMain.SetToolTip(cmdAbout, AboutTooltip)
         End If
     End Sub
