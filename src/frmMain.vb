@@ -7,12 +7,12 @@ Public Class frmMain
     ''' </summary>
     Private Seconds As Long = 1
     Private Number As Byte
-    Private Num As New Random
+    Private NumberGenerator As New Random
     Private AboutTooltip As String
 
     Public Function SecondsToTimeString(ByVal SecondsNum As Long, Optional ByVal WithMS As Boolean = False) As String
 
-        Dim Hours As String, Minutes As String, Secs As String, Milli As String, Return_ As String
+        Dim Hours As String, Minutes As String, Secs As String, Milli As String, TimeString As String
         ' Whole-seconds split by integer division, e.g. 3725 gives "01:02:05". Hours past 99 keep
         ' all their digits, and Milli is always 0 here.
         Hours = SecondsNum \ 3600
@@ -23,11 +23,11 @@ Public Class frmMain
         If Convert.ToString(Minutes).Length = 1 Then Minutes = "0" & Minutes
         If Convert.ToString(Secs).Length = 1 Then Secs = "0" & Secs
         If Convert.ToString(Secs).Length = 1 Then Secs = "0" & Secs
-        Return_ = Hours & ":" & Minutes & ":" & Secs
+        TimeString = Hours & ":" & Minutes & ":" & Secs
         If WithMS Then
-            Return_ &= ":" & Milli
+            TimeString &= ":" & Milli
         End If
-        Return Return_
+        Return TimeString
 
     End Function
 
@@ -40,9 +40,9 @@ Public Class frmMain
             If TryNum < 6 OrElse Number = nudChoise.Value Then
                 If Number <> nudChoise.Value Then
                     TryNum += 1
-                    Dim ZunichMore As String = "Х\З"
-                    If Number < nudChoise.Value Then ZunichMore = " больше " Else ZunichMore = " меньше "
-                    lblResult.Text = "Введенное число" & ZunichMore & "загаданного"
+                    Dim MoreOrLess As String = "Х\З"
+                    If Number < nudChoise.Value Then MoreOrLess = " больше " Else MoreOrLess = " меньше "
+                    lblResult.Text = "Введенное число" & MoreOrLess & "загаданного"
                     Debug.WriteLine(lblResult.Text)
                 Else
                     lblResult.Text = "Вы выиграли за " & SecondsToTimeString(Seconds) & " (попыток: " & TryNum & ")"
@@ -81,7 +81,7 @@ Public Class frmMain
 
         ' Rounding NextDouble * 100 gives 0 to 100 inclusive, which fits in a Byte. 0 and 100 each
         ' get only half the span of the other values, so they come up half as often.
-        Number = Math.Round(Math.Round(Num.NextDouble * 100))
+        Number = Math.Round(Math.Round(NumberGenerator.NextDouble * 100))
         Debug.WriteLine("Для отладчика. Число: " & Number)
         lblNum.Text = "Число: " & Number
         TryNum = 1
