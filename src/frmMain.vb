@@ -19,10 +19,10 @@ Public Class frmMain
         Minutes = (SecondsNum - Hours * 3600) \ 60
         Secs = SecondsNum - Hours * 3600 - Minutes * 60
         Milli = SecondsNum * 1000 - Hours * 3600 * 1000 - Minutes * 60 * 1000 - Secs * 1000
-        If Convert.ToString(Hours).Length = 1 Then Hours = "0" & Hours
-        If Convert.ToString(Minutes).Length = 1 Then Minutes = "0" & Minutes
-        If Convert.ToString(Secs).Length = 1 Then Secs = "0" & Secs
-        If Convert.ToString(Secs).Length = 1 Then Secs = "0" & Secs
+        If Hours.Length = 1 Then Hours = "0" & Hours
+        If Minutes.Length = 1 Then Minutes = "0" & Minutes
+        If Secs.Length = 1 Then Secs = "0" & Secs
+        If Secs.Length = 1 Then Secs = "0" & Secs
         TimeString = Hours & ":" & Minutes & ":" & Secs
         If WithMS Then
             TimeString &= ":" & Milli
@@ -81,7 +81,7 @@ Public Class frmMain
 
         ' Rounding NextDouble * 100 gives 0 to 100 inclusive, which fits in a Byte. 0 and 100 each
         ' get only half the span of the other values, so they come up half as often.
-        Number = Math.Round(Math.Round(NumberGenerator.NextDouble * 100))
+        Number = Math.Round(NumberGenerator.NextDouble * 100)
         Debug.WriteLine("Для отладчика. Число: " & Number)
         lblNum.Text = "Число: " & Number
         TryNum = 1
