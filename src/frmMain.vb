@@ -22,7 +22,6 @@ Public Class frmMain
         If Hours.Length = 1 Then Hours = "0" & Hours
         If Minutes.Length = 1 Then Minutes = "0" & Minutes
         If Secs.Length = 1 Then Secs = "0" & Secs
-        If Secs.Length = 1 Then Secs = "0" & Secs
         TimeString = Hours & ":" & Minutes & ":" & Secs
         If WithMS Then
             TimeString &= ":" & Milli
